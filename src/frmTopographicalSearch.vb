@@ -368,8 +368,7 @@ Public Class frmTopographicalSearch
         Word9 = txtObjTypofdon.Text
 
 
-        ' Emptiness is tested on the raw text, before strReplace removes apostrophes and doubled
-        ' spaces.
+        ' Emptiness is tested on the raw text, before strReplace halves doubled spaces.
         If cVal.Length > 0 Or cVal1.Length > 0 Or cVal2.Length > 0 Or cVal3.Length > 0 Or cVal4.Length > 0 Or cVal5.Length > 0 Or cVal6.Length > 0 Or cVal7.Length > 0 Or cVal8.Length > 0 Or Word1.Length > 0 Or
             Word2.Length > 0 Or Word3.Length > 0 Or Word4.Length > 0 Or Word5.Length > 0 Or Word6.Length > 0 Or Word7.Length > 0 Or Word8.Length > 0 Or Word9.Length > 0 Then
 
@@ -500,11 +499,6 @@ Public Class frmTopographicalSearch
 
     Public Function strReplace(ByVal word As String) As String
         If word.Length > 0 Then
-            ' Apostrophes are removed from the term before it is matched. For example, "King's" is
-            ' searched as "Kings".
-            If word.Contains("'") Then
-                word = word.Replace("'", "")
-            End If
             ' Replace works once, left to right, without overlaps. Four spaces become two and
             ' three spaces become two, so longer runs are not reduced to a single space.
             If word.Contains("  ") Then word = word.Replace("  ", " ")

@@ -86,6 +86,7 @@ Public Class SearchFormTests
         Dim both = Search(6, "thanj", 7, "kumba")
         Assert.Equal("ARE 52 of 1907", Assert.Single(both.Rows)("ARE"))
         Assert.Empty(Search(6, "thanj", 11, "pallava").Rows)
+        Assert.Single(Search(10, form.strReplace("headman's")).Rows)
     End Sub
 
     <Fact>
@@ -97,8 +98,8 @@ Public Class SearchFormTests
     End Sub
 
     <Fact>
-    Public Sub StrReplaceDropsApostrophesAndHalvesDoubledSpaces()
-        Assert.Equal("Kings name", form.strReplace("King's name"))
+    Public Sub StrReplaceKeepsApostrophesAndHalvesDoubledSpaces()
+        Assert.Equal("King's name", form.strReplace("King's name"))
         Assert.Equal("a b  c", form.strReplace("a  b    c"))
     End Sub
 End Class
