@@ -246,10 +246,11 @@ Public Class frmTopographicalSearch
     End Function
     '============================== Mesagebox Error coding ==================================
     Public Function LogError(ByVal Ex As Exception, Optional Message As String = "") As Boolean
-        ' Shows the exception text in a message box and swallows any error of its own, returning
-        ' True in every path.
+        ' Shows the message and the exception text in a message box and swallows any error of its
+        ' own, returning True in every path.
         Try
             Dim sException As String = ""
+            If Message <> "" Then sException &= Message & vbCrLf
             If (Ex IsNot Nothing) Then
                 sException &= "Exception : " & Ex.Message & vbCrLf
             End If
@@ -272,12 +273,12 @@ Public Class frmTopographicalSearch
             dtTable = New DataTable()
             OleAdap.Fill(dtTable)
             dtTable.TableName = ""
-            ' An empty result is returned as a new table with no columns, not the filled one with
-            ' its schema.
+            ' An empty result is returned with its schema, so callers can still sort and rename
+            ' its columns.
             If dtTable.Rows.Count > 0 Then
                 Return dtTable
             Else
-                Return New DataTable
+                Return dtTable
             End If
         Catch ex As Exception
             ' Any failure is shown in a message box and an empty table is returned, so callers
@@ -308,7 +309,7 @@ Public Class frmTopographicalSearch
             If dtTable.Rows.Count > 0 Then
                 Return dtTable
             Else
-                Return New DataTable
+                Return dtTable
             End If
         Catch ex As Exception
             Try
@@ -651,7 +652,7 @@ Public Class frmTopographicalSearch
     '================================== AutoComplete ===================================
 
     Private Sub getData1(dataCollection1 As AutoCompleteStringCollection)
-        ' An empty result or a query error returns a table with no columns.
+        ' A query error returns a table with no columns.
         dtAc1 = GetDetailToAutoComplete1()
         Dim dv1 As New DataView(dtAc1)
         dv1.Sort = "ARE ASC"
