@@ -275,11 +275,7 @@ Public Class frmTopographicalSearch
             dtTable.TableName = ""
             ' An empty result is returned with its schema, so callers can still sort and rename
             ' its columns.
-            If dtTable.Rows.Count > 0 Then
-                Return dtTable
-            Else
-                Return dtTable
-            End If
+            Return dtTable
         Catch ex As Exception
             ' Any failure is shown in a message box and an empty table is returned, so callers
             ' never receive an exception from here.
@@ -306,11 +302,7 @@ Public Class frmTopographicalSearch
             dtTable = New DataTable()
             OleAdap.Fill(dtTable)
             dtTable.TableName = ""
-            If dtTable.Rows.Count > 0 Then
-                Return dtTable
-            Else
-                Return dtTable
-            End If
+            Return dtTable
         Catch ex As Exception
             Try
                 LogError(ex, "Error in ExecuteQuery() method in DataManager. " & vbCrLf & query)
