@@ -606,8 +606,7 @@ Public Class frmTopographicalSearch
         ' " and then gets ");". With no non-empty word, the cut would eat into "WHERE (" instead.
         query = query.Substring(0, query.Length - 4)
         query &= ");"
-        Dim cQuery As String = String.Format(query)
-        Get_DetailBySearch = ExecuteQuery(cQuery, values)
+        Get_DetailBySearch = ExecuteQuery(query, values)
     End Function
 
     '=========================================Button Clear ===============================
