@@ -456,15 +456,12 @@ Public Class frmTopographicalSearch
     ''' </summary>
     Public Function dataSplit(ByVal cVal As String) As String
         Dim strArry() As String
-        Dim cText As String = ""
         Dim cWord1 As String = ""
-        cWord1 = ""
-        cText = cVal
-        If cText.Contains("||") Then
-            strArry = cText.Split(New String() {"||"}, StringSplitOptions.None)
+        If cVal.Contains("||") Then
+            strArry = cVal.Split(New String() {"||"}, StringSplitOptions.None)
             cWord1 = Trim(strArry(0))
         Else
-            cWord1 = Trim(cText)
+            cWord1 = Trim(cVal)
         End If
         Return cWord1
     End Function
@@ -475,17 +472,14 @@ Public Class frmTopographicalSearch
     ''' </summary>
     Public Function dataSplitforAc(ByVal cVal As String) As String
         Dim strArry() As String
-        Dim cText As String = ""
         Dim cWord1 As String = ""
-        cWord1 = ""
-        cText = cVal
-        If cText.Contains("||") Then
-            strArry = cText.Split(New String() {"||"}, StringSplitOptions.None)
+        If cVal.Contains("||") Then
+            strArry = cVal.Split(New String() {"||"}, StringSplitOptions.None)
             ' When the text contains "||", Split gives at least two parts, so index 1 always
             ' exists.
             cWord1 = Trim(strArry(1))
         Else
-            cWord1 = Trim(cText)
+            cWord1 = Trim(cVal)
         End If
         Return cWord1
     End Function
