@@ -1121,7 +1121,7 @@ Public Class frmTopographicalSearch
     Public Shadows Shared Sub DoubleBuffered(dgv As DataGridView, setting As Boolean)
         ' DataGridView.DoubleBuffered is protected, so it is reached through reflection with
         ' NonPublic. GetProperty searches the base classes, where Control declares it.
-        Dim dgvType As Type = dgv.[GetType]()
+        Dim dgvType As Type = dgv.GetType()
         Dim pi As System.Reflection.PropertyInfo = dgvType.GetProperty("DoubleBuffered", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
         pi.SetValue(dgv, setting, Nothing)
     End Sub
